@@ -1,0 +1,369 @@
+Imports System.Data.OleDb
+Imports System.Drawing.Drawing2D
+Imports System.Drawing.Imaging
+Imports System.Drawing.Text
+Imports iTextSharp
+Imports iTextSharp.text
+Imports iTextSharp.text.pdf
+Imports System.ComponentModel
+Imports System.Security
+Imports Microsoft.VisualBasic.Logging
+Imports System.Threading
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region "Fileds"
+
+
+    Dim mcstrAlphabet
+    Dim Con As New OleDbConnection
+    Dim ds As New DataSet
+
+#End Region
+
+#Region "Unhandled exceptions"
+    Public Sub New()
+
+        ' ThreadException covers exceptions thrown in UI event handlers, and UnhandledException
+        ' covers the rest.
+        AddHandler Application.ThreadException, AddressOf Me.OnThreadExecption
+        AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf Me.UnhandledExceptionEventRaised
+
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+    Private Sub OnThreadExecption(ByVal sender As [Object], ByVal e As ThreadExceptionEventArgs)
+        ' Handle the exception
+        MessageBox.Show(e.Exception.Message)
+    End Sub
+    Private Sub UnhandledExceptionEventRaised(ByVal sender As [Object], ByVal e As UnhandledExceptionEventArgs)
+        ' Only terminating exceptions are shown; the others pass without a message.
+        If e.IsTerminating Then
+
+            ' Handle the exception
+            MessageBox.Show(e.ExceptionObject.ToString())
+        End If
+    End Sub
+#End Region
+
+    ''' <summary>
+    ''' The index is ignored, so every index reads and writes the same single field.
+    ''' </summary>
+    Private Property TextHeight(ByVal index As Integer) As Integer
+        Get
+            Return _textHeight
+        End Get
+        Set(ByVal value As Integer)
+            _textHeight = value
+        End Set
+    End Property
+
+#Region "Circular Calc"
+    ''' <summary>
+    ''' Computes the volume for round sections, writes it and the package count into the form, and
+    ''' returns the volume.
+    ''' </summary>
+    Private Function CalculateCircular() _
+ As Single
+
+
+        Dim circularNumberResult As Integer
+        Dim result As Single
+
+        ' Avoid misscalulation if we have nothing
+        If NAtxt.Text = "" Then NAtxt.Text = 0
+        If PDtxt.Text = "" Then PDtxt.Text = 0
+        If DHtxt.Text = "" Then DHtxt.Text = 0
+        If DPtxt.Text = "" Then DPtxt.Text = 0
+
+        ' Volume is π × count × depth × (outer radius² − inner radius²) × SideTrack.Value, which
+        ' is the ring between the two diameters. Example: π × 2 × 10 × ((6/2)² − (4/2)²) = π × 100
+        ' ≈ 314.16 with SideTrack at 1.
+        result = Math.PI * CDbl(NAtxt.Text) * CDbl(PDtxt.Text) * ((((CDbl(DHtxt.Text)) / 2) ^ 2) - (((CDbl(DPtxt.Text)) / 2) ^ 2)) * SideTrack.Value
+        ' TotalTxt holds the unrounded volume, while numberTxt holds the rounded-up package count.
+        TotalTxt.Text = result
+
+        ' SelectedValue 1 to 6 picks the per-package divisor. UnitTrack 0 selects the first value
+        ' and any other position selects the second.
+        Select Case ListCalcType.SelectedValue
+
+            Case 1 'For a pipe
+                If UnitTrack.Value = 0 Then
+                    circularNumberResult = 18
+                Else
+                    circularNumberResult = 295
+
+
+                End If
+                'joint
+            Case 2
+                If UnitTrack.Value = 0 Then
+                    circularNumberResult = 36
+                Else
+                    circularNumberResult = 590
+
+
+                End If
+                ' column
+            Case 3
+                If UnitTrack.Value = 0 Then
+                    circularNumberResult = 54
+                Else
+                    circularNumberResult = 885
+
+
+                End If
+                'Slurry wall
+            Case 4
+                If UnitTrack.Value = 0 Then
+                    circularNumberResult = 1155
+                Else
+                    circularNumberResult = 18927
+
+                End If
+                'bored piles
+            Case 5
+                If UnitTrack.Value = 0 Then
+                    circularNumberResult = 600
+                Else
+                    circularNumberResult = 9832
+
+                End If
+                'Circular Main Routing
+            Case 6
+                If UnitTrack.Value = 0 Then
+                    circularNumberResult = 1350
+                Else
+                    circularNumberResult = 22120
+
+                End If
+            ' No type or an unknown type gives divisor 0. The check below turns that into a count
+            ' of 0 instead of dividing by zero.
+            Case Else
+                circularNumberResult = 0
+
+
+        End Select
+
+
+        If circularNumberResult = 0 Then
+            numberTxt.Text = 0
+        Else
+            ' Ceiling rounds a partial package up to a whole one, e.g. 314.16 / 18 = 17.45 becomes
+            ' 18.
+            numberTxt.Text = Math.Ceiling(result / circularNumberResult)
+        End If
+
+
+        Return result
+
+    End Function
+
+
+
+#End Region
+
+
+#Region "Rectangular Calc"
+
+    ''' <summary>
+    ''' Works like CalculateCircular but for rectangular sections, and returns the volume as Object.
+    ''' </summary>
+    Private Function Rectangular()
+
+
+        Dim combinedNumberResult As Integer
+        Dim result
+
+        ' An empty count becomes 1, not 0, so the formula still yields a volume from the
+        ' dimensions alone. Empty dimension fields become 0.
+        If na2txt.Text = "" Then na2txt.Text = 1
+        If pd2txt.Text = "" Then pd2txt.Text = 0
+        If hsizeTxt.Text = "" Then hsizeTxt.Text = 0
+        If lsizeTxt.Text = "" Then lsizeTxt.Text = 0
+        If Pwidth.Text = "" Then Pwidth.Text = 0
+        If Plength.Text = "" Then Plength.Text = 0
+
+
+        ' The opening area is subtracted from the outer area, then multiplied by count and depth.
+        ' Example: 1 × 5 × (10 × 8 − 4 × 3) = 5 × 68 = 340.
+        result = (CDbl(na2txt.Text) * CDbl(pd2txt.Text)) _
+       * (((CDbl(hsizeTxt.Text) * CDbl(lsizeTxt.Text)) - _
+       (CDbl(Pwidth.Text) * CDbl(Plength.Text))))
+
+
+        TotalTxt.Text = result
+
+        Select Case ListCalcType.SelectedValue
+
+            Case 1 'For a pipe
+                If UnitTrack.Value = 0 Then
+                    combinedNumberResult = 18
+                Else
+                    combinedNumberResult = 295
+
+
+                End If
+                'joint
+            Case 2
+                If UnitTrack.Value = 0 Then
+                    combinedNumberResult = 36
+                Else
+                    combinedNumberResult = 590
+
+
+                End If
+                ' column
+            Case 3
+                If UnitTrack.Value = 0 Then
+                    combinedNumberResult = 54
+                Else
+                    combinedNumberResult = 885
+
+
+                End If
+                'Slurry wall
+            Case 4
+                If UnitTrack.Value = 0 Then
+                    combinedNumberResult = 1155
+                Else
+                    combinedNumberResult = 18927
+
+                End If
+                'bored piles
+            Case 5
+                If UnitTrack.Value = 0 Then
+                    combinedNumberResult = 600
+                Else
+                    combinedNumberResult = 9832
+
+                End If
+                'Circular Main Routing
+            Case 6
+                If UnitTrack.Value = 0 Then
+                    combinedNumberResult = 1350
+                Else
+                    combinedNumberResult = 22120
+
+                End If
+            Case Else
+
+                combinedNumberResult = 0
+
+        End Select
+        If combinedNumberResult = 0 Then
+            numberTxt.Text = 0
+
+
+        Else
+            numberTxt.Text = Math.Ceiling(result / combinedNumberResult)
+        End If
+
+        Return result
+
+    End Function
+#End Region
+
+#Region "Calculate Joint"
+    '/// Joint
+
+    Private Function CalcJoint()
+
+        ' This is Single here and takes fractional divisors such as 294.967. The other two
+        ' routines use rounded Integer divisors such as 295, so the same volume can give a
+        ' different package count.
+        Dim combinedNumberResult As Single
+        Dim result
+
+
+        ' An empty count means one, as in the rectangular routine.
+        If NaJoint.Text = "" Then NaJoint.Text = 1
+        If JointDepth.Text = "" Then JointDepth.Text = 0
+        If lenJoint.Text = "" Then lenJoint.Text = 0
+        If AvgJoint.Text = "" Then AvgJoint.Text = 0
+        ' This is useful for yards
+        If UnitTrack.Value = 0 Then 'foot
+
+            ' The factor is 12 when UnitTrack is 0 and 100 otherwise. Example: 1 × 2 × 10 × 0.5 ×
+            ' 1 × 12 = 120. With the joint type and UnitTrack at 0 the divisor is 36, giving 3.33,
+            ' which is shown as 4.
+            result = CDbl(NaJoint.Text) * CDbl(JointDepth.Text) * CDbl(lenJoint.Text) * CDbl(AvgJoint.Text) * SideTrack.Value * (12)
+        Else
+            result = CDbl(NaJoint.Text) * CDbl(JointDepth.Text) * CDbl(lenJoint.Text) * CDbl(AvgJoint.Text) * SideTrack.Value * (100)
+        End If
+
+
+        TotalTxt.Text = result
+
+        Select Case ListCalcType.SelectedValue
+
+            Case 1 'For a pipe
+                If UnitTrack.Value = 0 Then
+                    combinedNumberResult = 18.0
+                Else
+                    combinedNumberResult = 294.967
+
+                End If
+                'joint
+            Case 2
+                If UnitTrack.Value = 0 Then
+                    combinedNumberResult = 36.0
+                Else
+                    combinedNumberResult = 589.934
+
+                End If
+                ' column
+            Case 3
+                If UnitTrack.Value = 0 Then
+                    combinedNumberResult = 54.00
+                Else
+                    combinedNumberResult = 884.9
+
+                End If
+                'Slurry wall
+            Case 4
+                If UnitTrack.Value = 0 Then
+                    combinedNumberResult = 1155.0
+                Else
+                    combinedNumberResult = 18927
+                End If
+                'bored piles
+            Case 5
+                If UnitTrack.Value = 0 Then
+                    combinedNumberResult = 600.0
+                Else
+                    combinedNumberResult = 9832
+                End If
+                'Circular Main Routing
+            Case 6
+                If UnitTrack.Value = 0 Then
+                    combinedNumberResult = 1350.0
+                Else
+                    combinedNumberResult = 22120
+                End If
+            Case Else
+                combinedNumberResult = 0
+
+
+        End Select
+        If combinedNumberResult = 0 Then
+            numberTxt.Text = 0
+        Else
+            numberTxt.Text = Math.Ceiling(result / combinedNumberResult)
+        End If
+        Return result
+
+    End Function
+
+#End Region
+
+
+#Region " Designer code "
+
+#End Region
+
+End Class
