@@ -16,7 +16,6 @@ Partial Public Class Form1
 #Region "Fileds"
 
 
-    Dim mcstrAlphabet
     Dim Con As New OleDbConnection
     Dim ds As New DataSet
 

@@ -427,10 +427,10 @@ Partial Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
-    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         Close()
     End Sub
-    Private Sub cmBPenetrating_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmBPenetrating_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmBPenetrating.SelectedIndexChanged
         Dim z, h As Integer
         Dim sSql As String
         test2.Text = 0

@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' Runs when the type changes. It loads the sub-type choices for the chosen penetrating item
     ''' and type, sets the prompt wording, and refreshes the matching systems and products.
     ''' </summary>
-    Private Sub CmbType_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbType_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbType.SelectedIndexChanged
 
         ' Zero marks the sub-type handler as suppressed while CmbSubType is rebound below. Binding
         ' raises its SelectedIndexChanged, and that handler skips its body while test3 is 0.
@@ -108,7 +108,7 @@ Partial Public Class Form1
     ''' Runs when the sub-type changes. It loads the level-4 choices under penetrating item, type
     ''' and sub-type, using the same suppress, fill and re-arm steps as the type handler.
     ''' </summary>
-    Private Sub CmbSubType_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbSubType_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbSubType.SelectedIndexChanged
 
         ' Suppresses the level-4 handler while CmbLevel4 is rebound below.
         test4.Text = 0
@@ -195,7 +195,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs when level 4 changes. It loads the level-5 choices filtered by all four ids above.
     ''' </summary>
-    Private Sub CmbLevel4_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbLevel4_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbLevel4.SelectedIndexChanged
 
         ' Suppresses the level-5 handler while Cmblevel5 is rebound.
         test5.Text = 0
@@ -274,7 +274,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs when level 5 changes. It loads the level-6 choices filtered by all five ids above.
     ''' </summary>
-    Private Sub Cmblevel5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Cmblevel5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmblevel5.SelectedIndexChanged
 
         ' Suppresses the level-6 handler while CmbLevel6 is rebound.
         Test6.Text = 0
@@ -349,7 +349,7 @@ Partial Public Class Form1
     ''' Runs when level 6 changes. It loads the level-7 choices. No prompt wording is set here, so
     ''' level7Lbl keeps its existing text.
     ''' </summary>
-    Private Sub CmbLevel6_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbLevel6_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbLevel6.SelectedIndexChanged
 
         ' Suppresses the level-7 handler while CmbLevel7 is rebound.
         Test7.Text = 0
@@ -419,7 +419,7 @@ Partial Public Class Form1
     ''' combo, Test7 is 0 and nothing runs here. The level-6 handler refreshes the lists itself
     ''' afterwards. This handler never calls findProduct.
     ''' </summary>
-    Private Sub CmbLevel7_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbLevel7_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbLevel7.SelectedIndexChanged
 
         If Test7.Text <> 0 Then
             Test7.Text = CmbLevel7.SelectedValue
