@@ -406,10 +406,21 @@ Partial Public Class Form1
     End Sub
     Private Sub CmbLevel7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
-    Private Sub DtgridSys_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
-
+    ''' <summary>
+    ''' The Document image is the last column and the hidden column before it holds the path. The
+    ''' "Soon" row's image is read-only and opens nothing.
+    ''' </summary>
+    Private Sub DtgridSys_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DtgridSys.CellContentClick, DTgridChooseProd.CellContentClick
+        Dim grid As DataGridView = sender
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex = grid.Columns.Count - 1 AndAlso Not grid.Item(e.ColumnIndex, e.RowIndex).ReadOnly Then
+            Process.Start(grid.Item(e.ColumnIndex - 1, e.RowIndex).Value)
+        End If
     End Sub
-    Private Sub shAllBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub shAllBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shAllBtn.Click
+        ' An empty code matches every system code.
+        TestCode.Text = ""
+        FindSystems()
+        findProduct()
     End Sub
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
@@ -425,9 +436,12 @@ Partial Public Class Form1
     Private Sub ListProd_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click, Button7.Click
+        ' ListChooseDoc and ListChooseSafety are in step with ListChooseProd.
+        Dim files As ListBox = If(sender Is Button2, ListChooseDoc, ListChooseSafety)
+        Process.Start("c:\renrilia\" & files.Items(ListChooseProd.SelectedIndex))
     End Sub
-    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click, Button6.Click, Button8.Click, Button9.Click
         Close()
     End Sub
     Private Sub cmBPenetrating_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmBPenetrating.SelectedIndexChanged
@@ -499,6 +513,21 @@ Partial Public Class Form1
         End If
         findProduct()
 
+    End Sub
+
+    ''' <summary>
+    ''' ListProd items read "id name": the product's description or MSDS is the file that the
+    ''' Products tab opens for the product of that name.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click, Button4.Click
+        Dim files As ListBox = If(sender Is Button3, ListChooseDoc, ListChooseSafety)
+        Dim name As String = Mid(ListProd.Text, InStr(ListProd.Text, " ") + 1)
+        Process.Start("c:\renrilia\" & files.Items(ListChooseProd.FindStringExact(name)))
+    End Sub
+
+    Private Sub ListChooseProd_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ListChooseProd.SelectedIndexChanged
+        ' Tag is 0 while Form1_Load binds the list.
+        If ListChooseProd.Tag = 1 Then FindSystemsProduct()
     End Sub
 
 End Class

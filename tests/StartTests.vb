@@ -24,4 +24,14 @@ Public Class StartTests
         Ui.Close(form)
         Assert.True(form.IsDisposed)
     End Sub
+
+    <Fact>
+    Sub EveryCloseButtonAsksFirst()
+        Dim form = Ui.Open()
+        For Each name In {"Button1", "Button6", "Button8", "Button9"}
+            Assert.Equal("Attention", Ui.Answering(DialogResult.No, Sub() Ui.Press(form, name)))
+            Assert.True(form.Visible)
+        Next
+        Ui.Close(form)
+    End Sub
 End Class

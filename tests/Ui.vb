@@ -34,6 +34,31 @@ Module Ui
         Return seen
     End Function
 
+    ' A click on a button: PerformClick acts only on a button that shows, so its tab comes first.
+    Sub Press(ByVal form As Form, ByVal name As String)
+        Dim button = Find(Of Button)(form, name)
+        Dim page As Control = button.Parent
+        Do Until TypeOf page Is TabPage
+            page = page.Parent
+        Loop
+        Find(Of TabControl)(form, "submittal").SelectedTab = CType(page, TabPage)
+        button.PerformClick()
+    End Sub
+
+    ' A click on a grid cell's content, as the grid raises it.
+    Sub ClickCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
+        Try
+            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+        Catch ex As Reflection.TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Sub
+
+    ' Opening a document is Process.Start, which under Mono here cannot reach a viewer and throws.
+    Sub AssertOpensDocument(ByVal act As Action)
+        Assert.Throws(Of ComponentModel.Win32Exception)(act)
+    End Sub
+
     Sub Close(ByVal form As Form)
         Answering(DialogResult.Yes, AddressOf form.Close)
     End Sub
