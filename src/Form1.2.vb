@@ -361,6 +361,59 @@ Partial Public Class Form1
 #End Region
 
 
+#Region "Calculator choices"
+
+    Private Sub ListCalcProd_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ListCalcProd.SelectedIndexChanged
+        ' Tag is 0 while Form1_Load binds the list.
+        If ListCalcProd.Tag = 1 Then
+            Dim sSql As String = "select code, name from calc_type where product_id = ? order by code"
+            da = New OleDb.OleDbDataAdapter(sSql, Con)
+            da.SelectCommand.Parameters.AddWithValue("?", ListCalcProd.SelectedValue)
+            If Not (ds.Tables("calcType") Is Nothing) Then
+                ds.Tables("calcType").Clear()
+            End If
+            da.Fill(ds, "calcType")
+            ' The members come first: binding selects the first type, which runs the calculation.
+            ListCalcType.DisplayMember = "name"
+            ListCalcType.ValueMember = "code"
+            ListCalcType.DataSource = ds.Tables("calcType")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' TypeTrack 0 is circular, 1 rectangular and 2 construction joint: each shows its own frame
+    ''' and inputs.
+    ''' </summary>
+    Private Sub TypeTrack_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TypeTrack.ValueChanged
+        ShowInputs(TypeTrack.Value = 0, Rect1, dhlbl, DHtxt, dplbl, DPtxt, pdlbl, PDtxt, nalbl, NAtxt)
+        ShowInputs(TypeTrack.Value = 1, Rect2, HZlbl, hswidLbl, hsizeTxt, hslenlbl, lsizeTxt, psizelbl, Label26, Pwidth, Label25, Plength, pd2lbl, pd2txt, na2lbl, na2txt)
+        ShowInputs(TypeTrack.Value = 2, Rect3, lenJointLbl, lenJoint, avgjointLbl, AvgJoint, JointdepthLbl, JointDepth, NAJointLbl, NaJoint)
+    End Sub
+
+    Private Sub ShowInputs(ByVal show As Boolean, ByVal ParamArray items() As Object)
+        For Each item In items
+            item.Visible = show
+        Next
+    End Sub
+
+    Private Sub ListCalcType_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ListCalcType.SelectedIndexChanged
+        Select Case TypeTrack.Value
+            Case 0
+                CalculateCircular()
+            Case 1
+                Rectangular()
+            Case Else
+                CalcJoint()
+        End Select
+    End Sub
+
+    ' The box around the unit choice switches between inches and centimeters.
+    Private Sub RectangleShape2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RectangleShape2.Click
+        UnitTrack.Value = 1 - UnitTrack.Value
+    End Sub
+
+#End Region
+
 #Region " Designer code "
 
 #End Region
