@@ -11,7 +11,7 @@ Partial Public Class Form1
         Dim count As Byte
         count = 0
 
-        For h As Byte = 0 To mylist.Items.Count - 1
+        For h As Integer = 0 To mylist.Items.Count - 1
             If mylist.GetItemCheckState(h) Then
                 count += 1
             End If
@@ -343,9 +343,11 @@ Partial Public Class Form1
         cmBPenetrating.DisplayMember = "description"
         cmBPenetrating.ValueMember = "id"
 
+        ListPenetrating.Tag = 0
         ListPenetrating.DataSource = ds.Tables("penetrating1")
         ListPenetrating.DisplayMember = "category"
         ListPenetrating.ValueMember = "code"
+        ListPenetrating.Tag = 1
 
         sSql = "select * from type"
         da = New System.Data.OleDb.OleDbDataAdapter(sSql, Con)
@@ -521,13 +523,118 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click, Button4.Click
         Dim files As ListBox = If(sender Is Button3, ListChooseDoc, ListChooseSafety)
-        Dim name As String = Mid(ListProd.Text, InStr(ListProd.Text, " ") + 1)
-        Process.Start("c:\renrilia\" & files.Items(ListChooseProd.FindStringExact(name)))
+        Process.Start(ProductFile(Mid(ListProd.Text, InStr(ListProd.Text, " ") + 1), files))
     End Sub
+
+    ''' <summary>
+    ''' The file of the product of that name: files is ListChooseDoc or ListChooseSafety, which are
+    ''' in step with ListChooseProd.
+    ''' </summary>
+    Private Function ProductFile(ByVal name As String, ByVal files As ListBox) As String
+        Return "c:\renrilia\" & files.Items(ListChooseProd.FindStringExact(name))
+    End Function
 
     Private Sub ListChooseProd_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ListChooseProd.SelectedIndexChanged
         ' Tag is 0 while Form1_Load binds the list.
         If ListChooseProd.Tag = 1 Then FindSystemsProduct()
     End Sub
+
+#Region "Submittals"
+    Private Sub ListPenetrating_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ListPenetrating.SelectedIndexChanged
+        ' Tag is 0 while Form1_Load binds the list, before it has made the sys table.
+        If ListPenetrating.Tag <> 1 Then Exit Sub
+        Dim sSql As String
+        sSql = "select category from submit_sub_categories where main_code = ? order by category"
+        da = New System.Data.OleDb.OleDbDataAdapter(sSql, Con)
+        da.SelectCommand.Parameters.AddWithValue("?", ListPenetrating.SelectedValue)
+        If Not (ds.Tables("subcategories") Is Nothing) Then
+            ds.Tables("subcategories").Clear()
+        End If
+        da.Fill(ds, "subcategories")
+        CheckSub.Items.Clear()
+        For Each row As DataRow In ds.Tables("subcategories").Rows
+            CheckSub.Items.Add(row.Item(0))
+        Next
+        FindSubmitSystems()
+        FindCheckedProducts()
+    End Sub
+
+    ''' <summary>
+    ''' ItemCheck comes before the check state changes, so the lists are refreshed once it has.
+    ''' </summary>
+    Private Sub CheckSub_ItemCheck(ByVal sender As Object, ByVal e As ItemCheckEventArgs) Handles CheckSub.ItemCheck, ListSystems.ItemCheck
+        If sender Is CheckSub Then
+            BeginInvoke(New MethodInvoker(AddressOf FindSubmitSystems))
+        End If
+        BeginInvoke(New MethodInvoker(AddressOf FindCheckedProducts))
+    End Sub
+
+    Private Sub FindCheckedProducts()
+        ListProducts.Items.Clear()
+        ListSafety.Items.Clear()
+        If CountChecked(ListSystems) > 0 Then
+            ' One call names every checked system, so a product that several of them use is
+            ' listed once.
+            findSubmitProduct("'" & String.Join("' or systems.system = '", ListSystems.CheckedItems.Cast(Of Object)) & "'")
+        End If
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox1.CheckedChanged, CheckBox2.CheckedChanged, CheckBox3.CheckedChanged
+        Dim list As CheckedListBox = If(sender Is CheckBox1, CheckSub, If(sender Is CheckBox2, ListSystems, ListProducts))
+        For x As Integer = 0 To list.Items.Count - 1
+            list.SetItemChecked(x, sender.Checked)
+        Next
+    End Sub
+
+    Private Function SystemDoc(ByVal sys As Object) As String
+        Dim sSql As String
+        Dim doc As String
+        sSql = "select doc from systems where system = ?"
+        da = New System.Data.OleDb.OleDbDataAdapter(sSql, Con)
+        da.SelectCommand.Parameters.AddWithValue("?", sys)
+        If Not (ds.Tables("systemDoc") Is Nothing) Then
+            ds.Tables("systemDoc").Clear()
+        End If
+        da.Fill(ds, "systemDoc")
+        doc = ds.Tables("systemDoc").Rows(0).Item(0)
+        Return "c:\renrilia\" & Strings.Left(doc, InStr(doc, "#") - 1)
+    End Function
+
+    Private Sub ListSystems_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles ListSystems.DoubleClick
+        Process.Start(SystemDoc(ListSystems.SelectedItem))
+    End Sub
+
+    ''' <summary>
+    ''' One PDF of the checked systems' documents, then the checked products' descriptions, then,
+    ''' with "Include MSDS", their MSDS.
+    ''' </summary>
+    Private Sub Button5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button5.Click
+        If CountChecked(ListSystems) = 0 Then
+            MsgBox("Please select at least one system.", MsgBoxStyle.Exclamation, "Submittal")
+            Exit Sub
+        End If
+        ' The folder that Label27 names.
+        Dim sFile As String = "c:\Renrilia\Pdf\Submittal.pdf"
+        IO.Directory.CreateDirectory("c:\Renrilia\Pdf")
+        Dim oPdfDoc As New Document()
+        Using oStream As New IO.FileStream(sFile, IO.FileMode.Create)
+            Dim oPdfWriter As PdfWriter = PdfWriter.GetInstance(oPdfDoc, oStream)
+            oPdfDoc.Open()
+            For Each sys As Object In ListSystems.CheckedItems
+                AddPdf(SystemDoc(sys), oPdfDoc, oPdfWriter)
+            Next
+            For Each x As Integer In ListProducts.CheckedIndices
+                AddPdf(ProductFile(ListProducts.Items(x), ListChooseDoc), oPdfDoc, oPdfWriter)
+            Next
+            If msdsChk.Checked Then
+                For Each x As Integer In ListProducts.CheckedIndices
+                    AddPdf("c:\renrilia\" & ListSafety.Items(x), oPdfDoc, oPdfWriter)
+                Next
+            End If
+            oPdfDoc.Close()
+        End Using
+        MsgBox("The submittal was created: " & sFile, MsgBoxStyle.Information, "Submittal")
+    End Sub
+#End Region
 
 End Class

@@ -29,7 +29,7 @@ Public Class StartTests
     Sub EveryCloseButtonAsksFirst()
         Dim form = Ui.Open()
         For Each name In {"Button1", "Button6", "Button8", "Button9"}
-            Assert.Equal("Attention", Ui.Answering(DialogResult.No, Sub() Ui.Press(form, name)))
+            Assert.Equal(name & " Attention", name & " " & Ui.Answering(DialogResult.No, Sub() Ui.Press(form, name)))
             Assert.True(form.Visible)
         Next
         Ui.Close(form)

@@ -45,13 +45,17 @@ Module Ui
         button.PerformClick()
     End Sub
 
-    ' A click on a grid cell's content, as the grid raises it.
-    Sub ClickCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
+    ' Raises a control's event as the control does, through its protected On... method.
+    Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
         Try
-            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+            target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {args})
         Catch ex As Reflection.TargetInvocationException
             Throw ex.InnerException
         End Try
+    End Sub
+
+    Sub ClickCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
+        Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(column, row))
     End Sub
 
     ' Opening a document is Process.Start, which under Mono here cannot reach a viewer and throws.

@@ -85,10 +85,9 @@ Public Class VolumeTests
         Dim form = Ui.Open()
         Dim unit = Ui.Find(Of TrackBar)(form, "UnitTrack")
         Dim container = Ui.Find(Of Microsoft.VisualBasic.PowerPacks.ShapeContainer)(form, "ShapeContainer2")
-        Dim click = GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        click.Invoke(container, {New MouseEventArgs(MouseButtons.Left, 1, 200, 80, 0)}) ' inside RectangleShape2
+        Ui.Raise(container, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 200, 80, 0)) ' inside RectangleShape2
         Assert.Equal(1, unit.Value)
-        click.Invoke(container, {New MouseEventArgs(MouseButtons.Left, 1, 200, 80, 0)})
+        Ui.Raise(container, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 200, 80, 0))
         Assert.Equal(0, unit.Value)
         Ui.Close(form)
     End Sub
