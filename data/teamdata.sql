@@ -40,6 +40,7 @@ INSERT INTO Product VALUES
  (6, 'RL Firestop Mortar', 'prod_6.pdf#prod_6.pdf#', 'msds_6.pdf'),
  (7, 'RL Spray Coating', 'prod_7.pdf#prod_7.pdf#', 'msds_7.pdf');
 
+-- Product_id 1: the system has only its second product.
 CREATE TABLE Systems (id INT PRIMARY KEY, System TEXT, Product_id INT, Product2_id INT, [Pipe Size] TEXT,
  Description TEXT, Insulation TEXT, [Sealant Depth] TEXT, [Max Hole size] TEXT, [Backing Material] TEXT, Doc TEXT);
 INSERT INTO Systems VALUES
@@ -52,7 +53,7 @@ INSERT INTO Systems VALUES
  (7, 'RL-F-2001', 4, 2, 'PVC pipe up to 4 in.', 'Concrete floor', 'None', '1/4 in.', '6 in.', 'None', 'sys_7.pdf#sys_7.pdf#'),
  (8, 'RL-W-2001', 4, 1, 'PVC pipe up to 6 in.', 'Gypsum wall', 'None', '1/4 in.', '8 in.', 'None', 'sys_8.pdf#sys_8.pdf#'),
  (9, 'RL-J-3001', 6, 7, 'None', 'Floor joint up to 2 in. wide', 'None', '1 in.', '2 in.', 'Mineral wool', 'sys_9.pdf#sys_9.pdf#'),
- (10, 'RL-C-4001', 7, 1, 'Cables up to 2 in. bundle', 'Gypsum wall', 'None', '1/2 in.', '4 in.', 'None', 'sys_10.pdf#sys_10.pdf#');
+ (10, 'RL-C-4001', 1, 7, 'Cables up to 2 in. bundle', 'Gypsum wall', 'None', '1/2 in.', '4 in.', 'None', 'sys_10.pdf#sys_10.pdf#');
 
 CREATE TABLE Systems_Code (Sustem_id INT, Code TEXT);
 INSERT INTO Systems_Code VALUES

@@ -124,9 +124,8 @@ Partial Public Class Form1
         Dim x2 As Integer = da.Fill(ds, "products")
 
         ListProd.Items.Clear()
-        ' x1 counts only the Product_id matches, and row 0 is handled here, which is why the loop
-        ' below starts at 1.
-        If x1 > 0 Then
+        ' Row 0, from either query, is handled here, which is why the loop below starts at 1.
+        If x1 + x2 > 0 Then
             ListProd.Items.Add(ds.Tables("products").Rows(0).Item(0) & " " & ds.Tables("products").Rows(0).Item(1))
         Else
             ListProd.Items.Add("No product available")
@@ -166,7 +165,7 @@ Partial Public Class Form1
         da = New System.Data.OleDb.OleDbDataAdapter(sSql, Con)
         Dim x2 As Integer = da.Fill(ds, "products")
 
-        If x1 > 0 Then
+        If x1 + x2 > 0 Then
             ListProducts.Items.Add(ds.Tables("products").Rows(0).Item(1))
         End If
         For v As Integer = 1 To ds.Tables("products").Rows.Count - 1

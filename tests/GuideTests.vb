@@ -31,6 +31,16 @@ Public Class GuideTests
     End Sub
 
     <Fact>
+    Sub ProductsOnlySecondInTheirSystemsAreListed()
+        Dim form = Ui.Open()
+        Dim applications = Ui.Find(Of ComboBox)(form, "cmBPenetrating")
+        applications.SelectedIndex = 1
+        applications.SelectedIndex = 0 ' Cable Bundle: RL-C-4001 has only a second product
+        Assert.Equal({"7 RL Spray Coating"}, Ui.Find(Of ListBox)(form, "ListProd").Items.Cast(Of String)())
+        Ui.Close(form)
+    End Sub
+
+    <Fact>
     Sub ALevelWithOneChoiceStaysHidden()
         Dim form = Ui.Open()
         Ui.Find(Of ComboBox)(form, "cmBPenetrating").SelectedIndex = 1 ' Construction Joint: one type

@@ -60,6 +60,16 @@ Public Class SubmittalTests
     End Sub
 
     <Fact>
+    Sub ASystemWithOnlyASecondProductListsIt()
+        Dim form = OpenOnPenetrations()
+        Check(Ui.Find(Of CheckedListBox)(form, "CheckSub"), "Cables", True)
+        Check(Ui.Find(Of CheckedListBox)(form, "ListSystems"), "RL-C-4001", True)
+        Assert.Equal({"RL Spray Coating"}, Items(Ui.Find(Of CheckedListBox)(form, "ListProducts")))
+        Assert.Equal({"msds_7.pdf"}, Items(Ui.Find(Of ListBox)(form, "ListSafety")))
+        Ui.Close(form)
+    End Sub
+
+    <Fact>
     Sub CheckUncheckAllActsOnItsList()
         Dim form = OpenOnPenetrations()
         Dim products = Ui.Find(Of CheckedListBox)(form, "ListProducts")
