@@ -11,7 +11,7 @@ INSERT INTO type VALUES (3, 'Floor'), (4, 'Wall');
 CREATE TABLE SubType (id INT PRIMARY KEY, subType TEXT);
 INSERT INTO SubType VALUES
  (1, 'Insulated'), (2, 'Uninsulated'), (7, 'Concrete'), (8, 'Gypsum board'),
- (15, '1 Hour'), (19, '2 Hours'), (30, 'All ratings');
+ (15, '1 Hour'), (19, '2 Hours'), (30, 'All ratings'), (31, 'With L rating');
 
 -- Each row is one path of the System Selection Guide; a system's code joins the ids of its path.
 CREATE TABLE Map (penetrating_id INT, type_id INT, subtype_id INT, level4_id INT, level5_id INT, level6_id INT, level7_id INT);
@@ -21,6 +21,7 @@ INSERT INTO Map VALUES
  (1, 4, 7, 2, 15, 30, NULL),
  (1, 4, 8, 1, 15, 30, NULL),
  (1, 4, 8, 2, 15, 30, NULL),
+ (1, 4, 8, 2, 15, 31, NULL),
  (1, 4, 8, 2, 19, 30, NULL),
  (2, 3, 7, NULL, NULL, NULL, NULL),
  (2, 4, 8, NULL, NULL, NULL, NULL),

@@ -23,6 +23,8 @@ Partial Public Class Form1
         level6Lbl.Visible = False
         CmbLevel6.Visible = False
 
+        level7Lbl.Visible = False
+        CmbLevel7.Visible = False
 
         ' The level above sets test2 to 0 while it rebinds CmbType. The text is converted to a
         ' number for this comparison, so "-1" or a real id passes.
@@ -119,6 +121,9 @@ Partial Public Class Form1
             level6Lbl.Visible = False
             CmbLevel6.Visible = False
 
+            level7Lbl.Visible = False
+            CmbLevel7.Visible = False
+
             Level4lbl.Visible = True
             CmbLevel4.Visible = True
             Dim sg As String = "select * from type"
@@ -201,6 +206,12 @@ Partial Public Class Form1
         test5.Text = 0
 
         If test4.Text <> 0 Then
+            level6Lbl.Visible = False
+            CmbLevel6.Visible = False
+
+            level7Lbl.Visible = False
+            CmbLevel7.Visible = False
+
             level5Lbl.Visible = True
             Cmblevel5.Visible = True
 
@@ -279,6 +290,9 @@ Partial Public Class Form1
         ' Suppresses the level-6 handler while CmbLevel6 is rebound.
         Test6.Text = 0
         If test5.Text <> 0 Then
+            level7Lbl.Visible = False
+            CmbLevel7.Visible = False
+
             level6Lbl.Visible = True
             CmbLevel6.Visible = True
 

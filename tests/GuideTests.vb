@@ -31,6 +31,25 @@ Public Class GuideTests
     End Sub
 
     <Fact>
+    Sub ChangingALevelHidesTheLevelsBelowIt()
+        Dim form = Ui.Open()
+        Ui.Find(Of ComboBox)(form, "cmBPenetrating").SelectedIndex = 3 ' Metallic Pipe
+        Ui.Find(Of ComboBox)(form, "CmbType").SelectedIndex = 1 ' Wall
+        Ui.Find(Of ComboBox)(form, "CmbSubType").SelectedIndex = 1 ' Gypsum board
+        Dim level4 = Ui.Find(Of ComboBox)(form, "CmbLevel4")
+        level4.SelectedIndex = 1 ' Uninsulated
+        Ui.Find(Of ComboBox)(form, "Cmblevel5").SelectedIndex = 1
+        Ui.Find(Of ComboBox)(form, "Cmblevel5").SelectedIndex = 0 ' 1 Hour: two choices below
+        Assert.True(Ui.Find(Of ComboBox)(form, "CmbLevel6").Visible)
+        Ui.Find(Of ComboBox)(form, "CmbLevel6").SelectedIndex = 1
+        Assert.True(Ui.Find(Of ComboBox)(form, "CmbLevel7").Visible)
+        level4.SelectedIndex = 0 ' Insulated
+        Assert.False(Ui.Find(Of ComboBox)(form, "CmbLevel6").Visible)
+        Assert.False(Ui.Find(Of ComboBox)(form, "CmbLevel7").Visible)
+        Ui.Close(form)
+    End Sub
+
+    <Fact>
     Sub ProductsOnlySecondInTheirSystemsAreListed()
         Dim form = Ui.Open()
         Dim applications = Ui.Find(Of ComboBox)(form, "cmBPenetrating")
