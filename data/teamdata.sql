@@ -56,6 +56,10 @@ INSERT INTO Systems VALUES
  (9, 'RL-J-3001', 6, 7, 'None', 'Floor joint up to 2 in. wide', 'None', '1 in.', '2 in.', 'Mineral wool', 'sys_9.pdf#sys_9.pdf#'),
  (10, 'RL-C-4001', 1, 7, 'Cables up to 2 in. bundle', 'Gypsum wall', 'None', '1/2 in.', '4 in.', 'None', 'sys_10.pdf#sys_10.pdf#');
 
+-- Floor joint systems with no guide code, enough that one product is used by over 255 systems.
+WITH RECURSIVE n(i) AS (SELECT 11 UNION ALL SELECT i + 1 FROM n WHERE i < 310)
+INSERT INTO Systems (id, System, Product_id, Product2_id, Doc) SELECT i, 'RL-J-' || (3000 + i), 5, 1, 'sys_9.pdf#sys_9.pdf#' FROM n;
+
 CREATE TABLE Systems_Code (Sustem_id INT, Code TEXT);
 INSERT INTO Systems_Code VALUES
  (1, '137215'), (2, '138215'), (3, '147215'), (4, '148115'), (5, '148215'), (6, '148219'),
@@ -74,6 +78,7 @@ INSERT INTO submit_sub_categories VALUES
 CREATE TABLE Submit_systems (code TEXT, systems INT);
 INSERT INTO Submit_systems VALUES
  ('21', 1), ('21', 3), ('21', 6), ('22', 7), ('22', 8), ('22', 6), ('24', 10), ('35', 9);
+INSERT INTO Submit_systems SELECT '35', id FROM Systems WHERE id > 10;
 
 -- Volume Calculator: the types offered for a product; code is what the calculations switch on
 -- (1 pipe, 2 joint, 3 column, 4 slurry wall, 5 bored piles, 6 circular main routing).

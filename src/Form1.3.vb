@@ -7,8 +7,8 @@ Partial Public Class Form1
     ''' Any state other than Unchecked counts, so indeterminate items are counted as well. An empty
     ''' list gives 0.
     ''' </summary>
-    Private Function CountChecked(ByVal mylist As CheckedListBox) As Byte
-        Dim count As Byte
+    Private Function CountChecked(ByVal mylist As CheckedListBox) As Integer
+        Dim count As Integer
         count = 0
 
         For h As Integer = 0 To mylist.Items.Count - 1
@@ -50,7 +50,7 @@ Partial Public Class Form1
 
         ListSystems.Items.Clear()
         If ds.Tables("sys").Rows.Count > 0 Then
-            For b As Byte = 0 To ds.Tables("sys").Rows.Count - 1
+            For b As Integer = 0 To ds.Tables("sys").Rows.Count - 1
                 ' The sys table was first filled at load with only the doc column, so Fill adds
                 ' System after it; Item(1) is the system name and Item(0) stays empty for these
                 ' rows.
@@ -244,9 +244,9 @@ Partial Public Class Form1
     ''' <summary>
     ''' Lists every system that uses the chosen product as either its first or its second product.
     ''' </summary>
-    Private Function FindSystemsProduct() As Byte
+    Private Function FindSystemsProduct() As Integer
         Dim sSql As String
-        Dim x5 As Byte
+        Dim x5 As Integer
         Dim chr As Integer
         Dim k As String
         sSql = "SELECT Systems.System, Systems.[Pipe Size],Systems.[description], Systems.Insulation, Systems.[Sealant Depth], Systems.[Max Hole size], Systems.[Backing Material], Systems.Doc, Product.id, Product_1.id FROM (Product INNER JOIN Systems ON Product.id = Systems.Product_id) INNER JOIN Product AS Product_1 ON Systems.Product2_id = Product_1.id GROUP BY Systems.System, Systems.[Pipe Size],Systems.[description], Systems.Insulation, Systems.[Sealant Depth], Systems.[Max Hole size], Systems.[Backing Material], Systems.Doc, Product.id, Product_1.id HAVING Product.id = ? Or Product_1.id = ?"

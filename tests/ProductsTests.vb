@@ -12,6 +12,8 @@ Public Class ProductsTests
         products.SelectedIndex = 0 ' RL Intumescent Sealant: first in three systems, second in one
         Assert.Equal("4", Ui.Find(Of TextBox)(form, "cnbofsys").Text)
         Assert.Equal({"RL-F-1001", "RL-F-2001", "RL-W-1002", "RL-W-1004"}, Enumerable.Range(0, 4).Select(Function(r) CStr(grid.Item(0, r).Value)).OrderBy(Function(s) s))
+        products.SelectedIndex = 3 ' RL Silicone Sealant: two guide systems and 300 floor joint systems
+        Assert.Equal("302", Ui.Find(Of TextBox)(form, "cnbofsys").Text)
         Ui.Close(form)
     End Sub
 

@@ -70,6 +70,25 @@ Public Class SubmittalTests
     End Sub
 
     <Fact>
+    Sub CheckAllListsAndChecksOverTwoHundredFiftyFiveSystems()
+        Dim form = Ui.Open()
+        Dim categories = Ui.Find(Of ListBox)(form, "ListPenetrating")
+        Dim systems = Ui.Find(Of CheckedListBox)(form, "ListSystems")
+        categories.SelectedIndex = 1
+        categories.SelectedIndex = 0 ' Joints: 301 floor joint systems
+        Ui.Answering(DialogResult.OK, Sub()
+                                          Ui.Find(Of CheckBox)(form, "CheckBox1").Checked = True
+                                          Application.DoEvents()
+                                          Ui.Find(Of CheckBox)(form, "CheckBox2").Checked = True
+                                          Application.DoEvents()
+                                      End Sub)
+        Assert.Equal(301, systems.Items.Count)
+        Assert.Equal(301, systems.CheckedItems.Count)
+        Assert.Equal({"RL Silicone Sealant", "RL Firestop Mortar", "RL Spray Coating"}, Items(Ui.Find(Of CheckedListBox)(form, "ListProducts")))
+        Ui.Close(form)
+    End Sub
+
+    <Fact>
     Sub CheckUncheckAllActsOnItsList()
         Dim form = OpenOnPenetrations()
         Dim products = Ui.Find(Of CheckedListBox)(form, "ListProducts")

@@ -13,14 +13,14 @@ Module Ui
         Return CType(form.Controls.Find(name, True)(0), T)
     End Function
 
-    ' Answers the next message box with the given button; returns its title ("" when none came).
+    ' Answers every message box that comes while act runs with the given button; returns the last
+    ' one's title ("" when none came).
     Function Answering(ByVal answer As DialogResult, ByVal act As Action) As String
         Dim seen As String = ""
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each open As Form In Application.OpenForms
                                        If open.GetType().Name = "MessageBoxForm" Then
-                                           timer.Stop()
                                            seen = open.Text
                                            open.DialogResult = answer
                                            open.Close()
