@@ -180,12 +180,15 @@ Partial Public Class Form1
             End If
             duplicate = False
         Next
-        For x As Integer = 0 To ListProducts.Items.Count - 1
+        ' Only the products that this call added get their MSDS, and the prod table holds only
+        ' this call's rows.
+        Dim first As Integer = ListSafety.Items.Count
+        For x As Integer = first To ListProducts.Items.Count - 1
             sSql = "select safety from product where product.product= ?"
             da = New System.Data.OleDb.OleDbDataAdapter(sSql, Con)
             da.SelectCommand.Parameters.AddWithValue("?", ListProducts.Items(x))
             da.Fill(ds, "prod")
-            ListSafety.Items.Add(ds.Tables("prod").Rows(x).Item(0))
+            ListSafety.Items.Add(ds.Tables("prod").Rows(x - first).Item(0))
         Next
         ' Cleared after the loop so the next call starts with an empty prod table.
         If Not IsNothing(ds.Tables("prod")) Then
