@@ -100,6 +100,9 @@ Partial Public Class Form1
                 oPdfContByte.AddTemplate(oPdfImportedPage, 1.0F, 0, 0, 1.0F, 0, 0)
             End If
         Next
+        ' The imported pages are written out now, so the input file can be closed.
+        oPdfWriter.FreeReader(oPdfReader)
+        oPdfReader.Close()
     End Sub
 
     Private Sub findProduct()
