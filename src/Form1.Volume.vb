@@ -13,7 +13,7 @@ Imports System.Threading
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "Fileds"
+#Region "Fields"
 
 
     Dim Con As New OleDbConnection
@@ -26,7 +26,7 @@ Partial Public Class Form1
 
         ' ThreadException covers exceptions thrown in UI event handlers, and UnhandledException
         ' covers the rest.
-        AddHandler Application.ThreadException, AddressOf Me.OnThreadExecption
+        AddHandler Application.ThreadException, AddressOf Me.OnThreadException
         AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf Me.UnhandledExceptionEventRaised
 
         ' This call is required by the Windows Form Designer.
@@ -35,7 +35,7 @@ Partial Public Class Form1
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
-    Private Sub OnThreadExecption(ByVal sender As [Object], ByVal e As ThreadExceptionEventArgs)
+    Private Sub OnThreadException(ByVal sender As [Object], ByVal e As ThreadExceptionEventArgs)
         ' Handle the exception
         MessageBox.Show(e.Exception.Message)
     End Sub
@@ -73,7 +73,7 @@ Partial Public Class Form1
         Dim circularNumberResult As Integer
         Dim result As Single
 
-        ' Avoid misscalulation if we have nothing
+        ' Avoid a miscalculation if we have nothing
         If NAtxt.Text = "" Then NAtxt.Text = 0
         If PDtxt.Text = "" Then PDtxt.Text = 0
         If DHtxt.Text = "" Then DHtxt.Text = 0
