@@ -35,8 +35,8 @@ Partial Public Class Form1
             ' This throwaway fill makes sure the "Subtype" table exists so Clear has something to
             ' act on. Clear then empties it, so the real fill below does not append to the
             ' previous selection's rows.
-            Dim sg As String = "select * from type"
-            da = New OleDb.OleDbDataAdapter(sg, Con)
+            Dim sSql As String = "select * from type"
+            da = New OleDb.OleDbDataAdapter(sSql, Con)
             da.Fill(ds, "Subtype")
             ds.Tables("Subtype").Clear()
             test2.Text = CmbType.SelectedValue
@@ -44,7 +44,7 @@ Partial Public Class Form1
             ' give "413".
             TestCode.Text = test.Text & test2.Text
             ' GROUP BY makes each sub-type appear once, even when many Map rows share it.
-            Dim put3 As String = "SELECT Map.penetrating_id, " & _
+            sSql = "SELECT Map.penetrating_id, " & _
              "Map.type_id, " & _
              "Map.subtype_id, " & _
              "SubType.subType " & _
@@ -58,13 +58,13 @@ Partial Public Class Form1
              "order by SubType.subType" & _
             ";"
 
-            da = New OleDb.OleDbDataAdapter(put3, Con)
+            da = New OleDb.OleDbDataAdapter(sSql, Con)
             ' OLE DB binds ? placeholders by position and ignores these names, so the AddWithValue
             ' order must match the order of the ? marks in the query.
             da.SelectCommand.Parameters.AddWithValue("@penetrating_id", CInt(test.Text))
             da.SelectCommand.Parameters.AddWithValue("@type_id", CInt(test2.Text))
-            Dim alpha As Integer
-            alpha = da.Fill(ds, "Subtype")
+            Dim choices As Integer
+            choices = da.Fill(ds, "Subtype")
             ' Setting DataSource raises CmbSubType's SelectedIndexChanged while test3 is still 0,
             ' so that handler only refreshes the lists.
             CmbSubType.DataSource = ds.Tables("Subtype")
@@ -72,7 +72,7 @@ Partial Public Class Form1
             CmbSubType.ValueMember = "subtype_id"
             ' With exactly one match there is nothing to choose, so the prompt is hidden and the
             ' single row stays selected.
-            If alpha = 1 Then
+            If choices = 1 Then
                 subtypelbl.Visible = False
                 CmbSubType.Visible = False
             End If
@@ -94,11 +94,9 @@ Partial Public Class Form1
 
         ' -1 re-arms the sub-type handler so later user changes run its body.
         test3.Text = -1
-        Dim value As Integer
         ' This also runs when the guard failed, so every rebinding from the level above still
         ' refreshes the system and product lists.
-        value = FindSystems()
-        If value = 0 Then FillSoon()
+        If FindSystems() = 0 Then FillSoon()
         findProduct()
 
 
@@ -126,15 +124,15 @@ Partial Public Class Form1
 
             Level4lbl.Visible = True
             CmbLevel4.Visible = True
-            Dim sg As String = "select * from type"
-            da = New OleDb.OleDbDataAdapter(sg, Con)
+            Dim sSql As String = "select * from type"
+            da = New OleDb.OleDbDataAdapter(sSql, Con)
             da.Fill(ds, "level4")
             ds.Tables("level4").Clear()
             test3.Text = CmbSubType.SelectedValue
             TestCode.Text = test.Text & test2.Text & test3.Text
 
             ' Level-4 names come from the SubType table, joined on level4_id.
-            Dim put4 As String = "SELECT Map.penetrating_id, " & _
+            sSql = "SELECT Map.penetrating_id, " & _
              "Map.type_id, " & _
              "Map.subtype_id," & _
              "Map.level4_id, " & _
@@ -151,17 +149,17 @@ Partial Public Class Form1
             ";"
 
 
-            da = New OleDb.OleDbDataAdapter(put4, Con)
+            da = New OleDb.OleDbDataAdapter(sSql, Con)
             da.SelectCommand.Parameters.AddWithValue("@penetrating_id", CInt(test.Text))
             da.SelectCommand.Parameters.AddWithValue("@type_id", CInt(test2.Text))
             da.SelectCommand.Parameters.AddWithValue("@subtype_id", CInt(test3.Text))
-            Dim alpha As Integer
-            alpha = da.Fill(ds, "level4")
+            Dim choices As Integer
+            choices = da.Fill(ds, "level4")
 
             CmbLevel4.DataSource = ds.Tables("level4")
             CmbLevel4.DisplayMember = "subtype"
             CmbLevel4.ValueMember = "level4_id"
-            If alpha = 1 Then
+            If choices = 1 Then
                 Level4lbl.Visible = False
                 CmbLevel4.Visible = False
             End If
@@ -188,9 +186,7 @@ Partial Public Class Form1
 
         ' Re-arms the level-4 handler for user changes.
         test4.Text = -1
-        Dim value As Integer
-        value = FindSystems()
-        If value = 0 Then FillSoon()
+        If FindSystems() = 0 Then FillSoon()
         findProduct()
 
     End Sub
@@ -215,14 +211,14 @@ Partial Public Class Form1
             level5Lbl.Visible = True
             Cmblevel5.Visible = True
 
-            Dim sg As String = "select * from type"
-            da = New OleDb.OleDbDataAdapter(sg, Con)
+            Dim sSql As String = "select * from type"
+            da = New OleDb.OleDbDataAdapter(sSql, Con)
             da.Fill(ds, "level5")
             ds.Tables("level5").Clear()
             test4.Text = CmbLevel4.SelectedValue
             TestCode.Text = test.Text & test2.Text & test3.Text & test4.Text
 
-            Dim put5 As String = "SELECT Map.penetrating_id, " & _
+            sSql = "SELECT Map.penetrating_id, " & _
              "Map.type_id, " & _
              "Map.subtype_id," & _
              "Map.level4_id," & _
@@ -240,20 +236,20 @@ Partial Public Class Form1
             "order by SubType.subType" & _
             ";"
 
-            ' The five AddWithValue calls must stay in the order of the placeholders in put5.
-            da = New OleDb.OleDbDataAdapter(put5, Con)
+            ' The four AddWithValue calls must stay in the order of the placeholders in the query.
+            da = New OleDb.OleDbDataAdapter(sSql, Con)
             da.SelectCommand.Parameters.AddWithValue("@penetrating_id", CInt(test.Text))
             da.SelectCommand.Parameters.AddWithValue("@type_id", CInt(test2.Text))
             da.SelectCommand.Parameters.AddWithValue("@subtype_id", CInt(test3.Text))
             da.SelectCommand.Parameters.AddWithValue("@level4_id", CInt(test4.Text))
-            Dim alpha As Integer
-            alpha = da.Fill(ds, "level5")
+            Dim choices As Integer
+            choices = da.Fill(ds, "level5")
 
 
             Cmblevel5.DataSource = ds.Tables("level5")
             Cmblevel5.DisplayMember = "subtype"
             Cmblevel5.ValueMember = "level5_id"
-            If alpha = 1 Then
+            If choices = 1 Then
                 level5Lbl.Visible = False
                 Cmblevel5.Visible = False
             End If
@@ -273,9 +269,7 @@ Partial Public Class Form1
         End If
 
         test5.Text = -1
-        Dim value As Integer
-        value = FindSystems()
-        If value = 0 Then FillSoon()
+        If FindSystems() = 0 Then FillSoon()
         findProduct()
 
     End Sub
@@ -296,14 +290,14 @@ Partial Public Class Form1
             level6Lbl.Visible = True
             CmbLevel6.Visible = True
 
-            Dim sg As String = "select * from type"
-            da = New OleDb.OleDbDataAdapter(sg, Con)
+            Dim sSql As String = "select * from type"
+            da = New OleDb.OleDbDataAdapter(sSql, Con)
             da.Fill(ds, "level6")
             ds.Tables("level6").Clear()
             test5.Text = Cmblevel5.SelectedValue
             TestCode.Text = test.Text & test2.Text & test3.Text & test4.Text & test5.Text
 
-            Dim put6 As String = "SELECT Map.penetrating_id, " & _
+            sSql = "SELECT Map.penetrating_id, " & _
              "Map.type_id, " & _
              "Map.subtype_id," & _
              "Map.level4_id," & _
@@ -323,20 +317,20 @@ Partial Public Class Form1
             "order by SubType.subType" & _
             ";"
 
-            da = New OleDb.OleDbDataAdapter(put6, Con)
+            da = New OleDb.OleDbDataAdapter(sSql, Con)
             da.SelectCommand.Parameters.AddWithValue("@penetrating_id", CInt(test.Text))
             da.SelectCommand.Parameters.AddWithValue("@type_id", CInt(test2.Text))
             da.SelectCommand.Parameters.AddWithValue("@subtype_id", CInt(test3.Text))
             da.SelectCommand.Parameters.AddWithValue("@level4_id", CInt(test4.Text))
             da.SelectCommand.Parameters.AddWithValue("@level5_id", CInt(test5.Text))
-            Dim alpha As Integer
-            alpha = da.Fill(ds, "level6")
+            Dim choices As Integer
+            choices = da.Fill(ds, "level6")
 
             CmbLevel6.DataSource = ds.Tables("level6")
             CmbLevel6.DisplayMember = "subtype"
             CmbLevel6.ValueMember = "level6_id"
 
-            If alpha = 1 Then
+            If choices = 1 Then
                 level6Lbl.Visible = False
                 CmbLevel6.Visible = False
             End If
@@ -351,9 +345,7 @@ Partial Public Class Form1
         End If
 
         Test6.Text = -1
-        Dim value As Integer
-        value = FindSystems()
-        If value = 0 Then FillSoon()
+        If FindSystems() = 0 Then FillSoon()
         findProduct()
     End Sub
 #End Region
@@ -371,14 +363,14 @@ Partial Public Class Form1
 
             level7Lbl.Visible = True
             CmbLevel7.Visible = True
-            Dim sg As String = "select * from type"
-            da = New OleDb.OleDbDataAdapter(sg, Con)
+            Dim sSql As String = "select * from type"
+            da = New OleDb.OleDbDataAdapter(sSql, Con)
             da.Fill(ds, "level7")
             ds.Tables("level7").Clear()
             Test6.Text = CmbLevel6.SelectedValue
             TestCode.Text = test.Text & test2.Text & test3.Text & test4.Text & test5.Text & Test6.Text
 
-            Dim put7 As String = "SELECT Map.penetrating_id, " & _
+            sSql = "SELECT Map.penetrating_id, " & _
              "Map.type_id, " & _
              "Map.subtype_id," & _
              "Map.level4_id," & _
@@ -401,30 +393,28 @@ Partial Public Class Form1
             ";"
 
 
-            da = New OleDb.OleDbDataAdapter(put7, Con)
+            da = New OleDb.OleDbDataAdapter(sSql, Con)
             da.SelectCommand.Parameters.AddWithValue("@penetrating_id", CInt(test.Text))
             da.SelectCommand.Parameters.AddWithValue("@type_id", CInt(test2.Text))
             da.SelectCommand.Parameters.AddWithValue("@subtype_id", CInt(test3.Text))
             da.SelectCommand.Parameters.AddWithValue("@level4_id", CInt(test4.Text))
             da.SelectCommand.Parameters.AddWithValue("@level5_id", CInt(test5.Text))
             da.SelectCommand.Parameters.AddWithValue("@level6_id", CInt(Test6.Text))
-            Dim alpha As Integer
-            alpha = da.Fill(ds, "level7")
+            Dim choices As Integer
+            choices = da.Fill(ds, "level7")
 
             CmbLevel7.DataSource = ds.Tables("level7")
             CmbLevel7.DisplayMember = "subtype"
             CmbLevel7.ValueMember = "level7_id"
 
-            If alpha = 1 Then
+            If choices = 1 Then
                 level7Lbl.Visible = False
                 CmbLevel7.Visible = False
             End If
         End If
 
         Test7.Text = -1
-        Dim value As Integer
-        value = FindSystems()
-        If value = 0 Then FillSoon()
+        If FindSystems() = 0 Then FillSoon()
         findProduct()
     End Sub
 #End Region
@@ -439,9 +429,7 @@ Partial Public Class Form1
             Test7.Text = CmbLevel7.SelectedValue
             ' All seven ids are joined with no separator, as at the upper levels.
             TestCode.Text = test.Text & test2.Text & test3.Text & test4.Text & test5.Text & Test6.Text & Test7.Text
-            Dim value As Integer
-            value = FindSystems()
-            If value = 0 Then FillSoon()
+            If FindSystems() = 0 Then FillSoon()
         End If
     End Sub
 End Class

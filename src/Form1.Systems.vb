@@ -205,8 +205,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Function FindSystems() As Integer
         Dim sSql As String
-        Dim x5, chr As Integer
-        Dim k As String
+        Dim found, hashAt As Integer
         ' Product Name lists only the first product when Product2_id is 1, otherwise both, e.g.
         ' "A, B".
         sSql = "SELECT Systems.System, IIf([Systems]![Product2_id]=1,[Product]![Product],[Product]![Product] & ', ' & [Product_1]![Product]) AS [Product Name], Systems.[Pipe Size], Systems.Description, Systems.Insulation, Systems.[Sealant Depth], Systems.[Max Hole size], Systems.[Backing Material], Systems.Doc FROM (Product INNER JOIN (Systems_Code INNER JOIN Systems ON Systems_Code.Sustem_id = Systems.id) ON Product.id = Systems.Product_id) INNER JOIN Product AS Product_1 ON Systems.Product2_id = Product_1.id  WHERE Systems_Code.Code Like ? GROUP BY Systems.System, IIf([Systems]![Product2_id]=1,[Product]![Product],[Product]![Product] & ', ' & [Product_1]![Product]), Systems.[Pipe Size], Systems.Description, Systems.Insulation, Systems.[Sealant Depth], Systems.[Max Hole size], Systems.[Backing Material], Systems.Doc "
@@ -217,7 +216,7 @@ Partial Public Class Form1
             ds.Tables("systems").Clear()
         End If
 
-        x5 = da.Fill(ds, "systems")
+        found = da.Fill(ds, "systems")
 
         DtgridSys.Rows.Clear()
         For w As Integer = 0 To ds.Tables("systems").Rows.Count - 1
@@ -235,16 +234,15 @@ Partial Public Class Form1
             ' non-null Doc must contain '#': with none, InStr gives 0 and Left gets -1, which
             ' throws.
             If Not IsDBNull(ds.Tables("systems").Rows(w).Item(8)) Then
-                chr = InStr(ds.Tables("systems").Rows(w).Item(8), "#")
-                k = "c:\renrilia\" & Strings.Left(ds.Tables("systems").Rows(w).Item(8), chr - 1)
-                DtgridSys.Item(8, w).Value = k
+                hashAt = InStr(ds.Tables("systems").Rows(w).Item(8), "#")
+                DtgridSys.Item(8, w).Value = "c:\renrilia\" & Strings.Left(ds.Tables("systems").Rows(w).Item(8), hashAt - 1)
             End If
             DtgridSys.Item(9, w).Value = System.Drawing.Image.FromFile("c:\renrilia\pdf_icon.jpg")
             DtgridSys.Item(9, 0).ReadOnly = False
         Next
 
         NbOfSys.Text = ds.Tables("systems").Rows.Count
-        Return x5
+        Return found
 
     End Function
     ''' <summary>
@@ -252,9 +250,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Function FindSystemsProduct() As Integer
         Dim sSql As String
-        Dim x5 As Integer
-        Dim chr As Integer
-        Dim k As String
+        Dim found As Integer
+        Dim hashAt As Integer
         sSql = "SELECT Systems.System, Systems.[Pipe Size],Systems.[description], Systems.Insulation, Systems.[Sealant Depth], Systems.[Max Hole size], Systems.[Backing Material], Systems.Doc, Product.id, Product_1.id FROM (Product INNER JOIN Systems ON Product.id = Systems.Product_id) INNER JOIN Product AS Product_1 ON Systems.Product2_id = Product_1.id GROUP BY Systems.System, Systems.[Pipe Size],Systems.[description], Systems.Insulation, Systems.[Sealant Depth], Systems.[Max Hole size], Systems.[Backing Material], Systems.Doc, Product.id, Product_1.id HAVING Product.id = ? Or Product_1.id = ?"
         da = New System.Data.OleDb.OleDbDataAdapter(sSql, Con)
         ' OLE DB binds each ? by position, not by name, so the same id is passed once for
@@ -266,7 +263,7 @@ Partial Public Class Form1
             ds.Tables("Prodsystems").Clear()
         End If
 
-        x5 = da.Fill(ds, "Prodsystems")
+        found = da.Fill(ds, "Prodsystems")
 
         DTgridChooseProd.Rows.Clear()
         For w As Integer = 0 To ds.Tables("Prodsystems").Rows.Count - 1
@@ -279,15 +276,14 @@ Partial Public Class Form1
             DTgridChooseProd.Item(5, w).Value = ds.Tables("Prodsystems").Rows(w).Item(5)
             DTgridChooseProd.Item(6, w).Value = ds.Tables("Prodsystems").Rows(w).Item(6)
             If Not IsDBNull(ds.Tables("Prodsystems").Rows(w).Item(7)) Then
-                chr = InStr(ds.Tables("Prodsystems").Rows(w).Item(7), "#")
-                k = "c:\renrilia\" & Strings.Left(ds.Tables("Prodsystems").Rows(w).Item(7), chr - 1)
-                DTgridChooseProd.Item(7, w).Value = k
+                hashAt = InStr(ds.Tables("Prodsystems").Rows(w).Item(7), "#")
+                DTgridChooseProd.Item(7, w).Value = "c:\renrilia\" & Strings.Left(ds.Tables("Prodsystems").Rows(w).Item(7), hashAt - 1)
             End If
             DTgridChooseProd.Item(8, w).Value = System.Drawing.Image.FromFile("c:\renrilia\pdf_icon.jpg")
             DTgridChooseProd.Item(8, 0).ReadOnly = False
         Next
         cnbofsys.Text = ds.Tables("Prodsystems").Rows.Count
-        Return x5
+        Return found
     End Function
 
     ''' <summary>
@@ -309,11 +305,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim y As Byte
-        y = MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Attention")
-        'MsgBoxResult.Yes = 6
-        If y = 7 Then
-            ' Answering No (7) keeps the form open; the connection is closed only on Yes.
+        If MsgBox("Are you sure you want to exit?", MsgBoxStyle.YesNo, "Attention") = MsgBoxResult.No Then
+            ' Answering No keeps the form open; the connection is closed only on Yes.
             e.Cancel = True
         Else
             da.Dispose()
@@ -325,8 +318,7 @@ Partial Public Class Form1
 
     End Sub
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim x, n, x4 As Integer
-        Dim Root As String
+        Dim x, hashAt, systemCount As Integer
         Dim sSql As String
 
         ' While test.Text is 0, cmBPenetrating_SelectedIndexChanged skips the type setup. It
@@ -364,7 +356,7 @@ Partial Public Class Form1
         ' This first fill makes doc the first column of the sys table; every later fill into sys
         ' adds its own columns after it.
         da.Fill(ds, "sys")
-        x4 = ds.Tables("sys").Rows.Count
+        systemCount = ds.Tables("sys").Rows.Count
 
 
         sSql = "select * from product where id <>1"
@@ -381,12 +373,11 @@ Partial Public Class Form1
         ' ListChooseDoc and ListChooseSafety get one entry per chooseprod row, so index i in each
         ' lines up with row i of ListChooseProd. Column 2 of every row must contain '#'.
         For x = 0 To ds.Tables("chooseprod").Rows.Count - 1
-            n = (InStr(ds.Tables("chooseprod").Rows(x).Item(2), "#"))
-            Root = Strings.Left(ds.Tables("chooseprod").Rows(x).Item(2), n - 1)
-            ListChooseDoc.Items.Add(Root)
+            hashAt = InStr(ds.Tables("chooseprod").Rows(x).Item(2), "#")
+            ListChooseDoc.Items.Add(Strings.Left(ds.Tables("chooseprod").Rows(x).Item(2), hashAt - 1))
             ListChooseSafety.Items.Add(ds.Tables("chooseprod").Rows(x).Item(3))
         Next
-        If x4 = 0 Then
+        If systemCount = 0 Then
             FillSoon()
         End If
 
@@ -452,7 +443,7 @@ Partial Public Class Form1
         Close()
     End Sub
     Private Sub cmBPenetrating_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmBPenetrating.SelectedIndexChanged
-        Dim z, h As Integer
+        Dim choices As Integer
         Dim sSql As String
         test2.Text = 0
 
@@ -492,13 +483,13 @@ Partial Public Class Form1
 
             sSql = "SELECT Map.type_id, Type.Description FROM [Map] INNER JOIN [Type] ON Map.type_id = Type.id where penetrating_id= " & CInt(test.Text) & " GROUP BY Map.type_id, Type.Description order by Type.Description;"
             da = New System.Data.OleDb.OleDbDataAdapter(sSql, Con)
-            h = da.Fill(ds, "type")
+            choices = da.Fill(ds, "type")
             CmbType.DataSource = ds.Tables("type")
             CmbType.DisplayMember = "description"
             CmbType.ValueMember = "type_id"
 
             ' With a single type there is nothing to choose, so the picker is hidden.
-            If h = 1 Then
+            If choices = 1 Then
                 typelbl.Visible = False
                 CmbType.Visible = False
             End If
@@ -513,9 +504,8 @@ Partial Public Class Form1
         ' test2 is 0 while the pickers are rebuilt and -1 once the grid and product list are
         ' refreshed.
         test2.Text = -1
-        z = FindSystems()
         ' With no systems, the grid shows a placeholder row instead of staying empty.
-        If z = 0 Then
+        If FindSystems() = 0 Then
             FillSoon()
         End If
         findProduct()
