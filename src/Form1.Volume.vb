@@ -70,7 +70,7 @@ Partial Public Class Form1
  As Single
 
 
-        Dim circularNumberResult As Integer
+        Dim packageVolume As Integer
         Dim result As Single
 
         ' Avoid a miscalculation if we have nothing
@@ -92,69 +92,69 @@ Partial Public Class Form1
 
             Case 1 'For a pipe
                 If UnitTrack.Value = 0 Then
-                    circularNumberResult = 18
+                    packageVolume = 18
                 Else
-                    circularNumberResult = 295
+                    packageVolume = 295
 
 
                 End If
                 'joint
             Case 2
                 If UnitTrack.Value = 0 Then
-                    circularNumberResult = 36
+                    packageVolume = 36
                 Else
-                    circularNumberResult = 590
+                    packageVolume = 590
 
 
                 End If
                 ' column
             Case 3
                 If UnitTrack.Value = 0 Then
-                    circularNumberResult = 54
+                    packageVolume = 54
                 Else
-                    circularNumberResult = 885
+                    packageVolume = 885
 
 
                 End If
                 'Slurry wall
             Case 4
                 If UnitTrack.Value = 0 Then
-                    circularNumberResult = 1155
+                    packageVolume = 1155
                 Else
-                    circularNumberResult = 18927
+                    packageVolume = 18927
 
                 End If
                 'bored piles
             Case 5
                 If UnitTrack.Value = 0 Then
-                    circularNumberResult = 600
+                    packageVolume = 600
                 Else
-                    circularNumberResult = 9832
+                    packageVolume = 9832
 
                 End If
                 'Circular Main Routing
             Case 6
                 If UnitTrack.Value = 0 Then
-                    circularNumberResult = 1350
+                    packageVolume = 1350
                 Else
-                    circularNumberResult = 22120
+                    packageVolume = 22120
 
                 End If
             ' No type or an unknown type gives divisor 0. The check below turns that into a count
             ' of 0 instead of dividing by zero.
             Case Else
-                circularNumberResult = 0
+                packageVolume = 0
 
 
         End Select
 
 
-        If circularNumberResult = 0 Then
+        If packageVolume = 0 Then
             numberTxt.Text = 0
         Else
             ' Ceiling rounds a partial package up to a whole one, e.g. 314.16 / 18 = 17.45 becomes
             ' 18.
-            numberTxt.Text = Math.Ceiling(result / circularNumberResult)
+            numberTxt.Text = Math.Ceiling(result / packageVolume)
         End If
 
 
@@ -175,7 +175,7 @@ Partial Public Class Form1
     Private Function Rectangular()
 
 
-        Dim combinedNumberResult As Integer
+        Dim packageVolume As Integer
         Dim result
 
         ' An empty count becomes 1, not 0, so the formula still yields a volume from the
@@ -201,65 +201,65 @@ Partial Public Class Form1
 
             Case 1 'For a pipe
                 If UnitTrack.Value = 0 Then
-                    combinedNumberResult = 18
+                    packageVolume = 18
                 Else
-                    combinedNumberResult = 295
+                    packageVolume = 295
 
 
                 End If
                 'joint
             Case 2
                 If UnitTrack.Value = 0 Then
-                    combinedNumberResult = 36
+                    packageVolume = 36
                 Else
-                    combinedNumberResult = 590
+                    packageVolume = 590
 
 
                 End If
                 ' column
             Case 3
                 If UnitTrack.Value = 0 Then
-                    combinedNumberResult = 54
+                    packageVolume = 54
                 Else
-                    combinedNumberResult = 885
+                    packageVolume = 885
 
 
                 End If
                 'Slurry wall
             Case 4
                 If UnitTrack.Value = 0 Then
-                    combinedNumberResult = 1155
+                    packageVolume = 1155
                 Else
-                    combinedNumberResult = 18927
+                    packageVolume = 18927
 
                 End If
                 'bored piles
             Case 5
                 If UnitTrack.Value = 0 Then
-                    combinedNumberResult = 600
+                    packageVolume = 600
                 Else
-                    combinedNumberResult = 9832
+                    packageVolume = 9832
 
                 End If
                 'Circular Main Routing
             Case 6
                 If UnitTrack.Value = 0 Then
-                    combinedNumberResult = 1350
+                    packageVolume = 1350
                 Else
-                    combinedNumberResult = 22120
+                    packageVolume = 22120
 
                 End If
             Case Else
 
-                combinedNumberResult = 0
+                packageVolume = 0
 
         End Select
-        If combinedNumberResult = 0 Then
+        If packageVolume = 0 Then
             numberTxt.Text = 0
 
 
         Else
-            numberTxt.Text = Math.Ceiling(result / combinedNumberResult)
+            numberTxt.Text = Math.Ceiling(result / packageVolume)
         End If
 
         Return result
@@ -275,7 +275,7 @@ Partial Public Class Form1
         ' This is Single here and takes fractional divisors such as 294.967. The other two
         ' routines use rounded Integer divisors such as 295, so the same volume can give a
         ' different package count.
-        Dim combinedNumberResult As Single
+        Dim packageVolume As Single
         Dim result
 
 
@@ -302,57 +302,57 @@ Partial Public Class Form1
 
             Case 1 'For a pipe
                 If UnitTrack.Value = 0 Then
-                    combinedNumberResult = 18.0
+                    packageVolume = 18.0
                 Else
-                    combinedNumberResult = 294.967
+                    packageVolume = 294.967
 
                 End If
                 'joint
             Case 2
                 If UnitTrack.Value = 0 Then
-                    combinedNumberResult = 36.0
+                    packageVolume = 36.0
                 Else
-                    combinedNumberResult = 589.934
+                    packageVolume = 589.934
 
                 End If
                 ' column
             Case 3
                 If UnitTrack.Value = 0 Then
-                    combinedNumberResult = 54.00
+                    packageVolume = 54.00
                 Else
-                    combinedNumberResult = 884.9
+                    packageVolume = 884.9
 
                 End If
                 'Slurry wall
             Case 4
                 If UnitTrack.Value = 0 Then
-                    combinedNumberResult = 1155.0
+                    packageVolume = 1155.0
                 Else
-                    combinedNumberResult = 18927
+                    packageVolume = 18927
                 End If
                 'bored piles
             Case 5
                 If UnitTrack.Value = 0 Then
-                    combinedNumberResult = 600.0
+                    packageVolume = 600.0
                 Else
-                    combinedNumberResult = 9832
+                    packageVolume = 9832
                 End If
                 'Circular Main Routing
             Case 6
                 If UnitTrack.Value = 0 Then
-                    combinedNumberResult = 1350.0
+                    packageVolume = 1350.0
                 Else
-                    combinedNumberResult = 22120
+                    packageVolume = 22120
                 End If
             Case Else
-                combinedNumberResult = 0
+                packageVolume = 0
 
 
         End Select
-        If combinedNumberResult = 0 Then
+        If packageVolume = 0 Then
             numberTxt.Text = 0
         Else
-            numberTxt.Text = Math.Ceiling(result / combinedNumberResult)
+            numberTxt.Text = Math.Ceiling(result / packageVolume)
         End If
         Return result
 
