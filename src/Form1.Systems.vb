@@ -324,8 +324,8 @@ Partial Public Class Form1
         ' While test.Text is 0, cmBPenetrating_SelectedIndexChanged skips the type setup. It
         ' becomes -1 once the lookup tables are filled.
         test.Text = 0
-        dP = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\renrilia\teamdata.mdb; Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
-        Con.ConnectionString = dP
+        connectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\renrilia\teamdata.mdb; Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+        Con.ConnectionString = connectionString
         Con.Open()
 
         sSql = "select * from penetrating order by description"

@@ -157,7 +157,7 @@ Partial Public Class Form1
     ''' These fields are private to Form1 but shared by every method in its partial files. Any
     ''' method can see state left behind by another.
     ''' </summary>
-    Private dP As String
+    Private connectionString As String
     Dim da As OleDbDataAdapter
     Private _textHeight As Integer
     Private Property mcstrAlphabet As Object
