@@ -35,11 +35,11 @@ Partial Public Class Form1
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
-    Private Sub OnThreadException(ByVal sender As [Object], ByVal e As ThreadExceptionEventArgs)
+    Private Sub OnThreadException(ByVal sender As Object, ByVal e As ThreadExceptionEventArgs)
         ' Handle the exception
         MessageBox.Show(e.Exception.Message)
     End Sub
-    Private Sub UnhandledExceptionEventRaised(ByVal sender As [Object], ByVal e As UnhandledExceptionEventArgs)
+    Private Sub UnhandledExceptionEventRaised(ByVal sender As Object, ByVal e As UnhandledExceptionEventArgs)
         ' Only terminating exceptions are shown; the others pass without a message.
         If e.IsTerminating Then
 
